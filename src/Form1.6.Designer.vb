@@ -1,0 +1,55 @@
+Partial Class Form1
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+    Friend WithEvents panHesloProUložení As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents tbPassSave As ComponentFactory.Krypton.Toolkit.KryptonTextBox
+    Friend WithEvents KryptonButton8 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonLabel20 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents ImageSlider6 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents KryptonHeader9 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents panVytvořeníHesla As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents KryptonButton7 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents tbNewPassFile As ComponentFactory.Krypton.Toolkit.KryptonTextBox
+    Friend WithEvents KryptonLabel23 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents tbNewPass2File As ComponentFactory.Krypton.Toolkit.KryptonTextBox
+    Friend WithEvents ImageSlider5 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents KryptonHeader8 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents panHesloVstup As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents tbHesloProVstup As ComponentFactory.Krypton.Toolkit.KryptonTextBox
+    Friend WithEvents KryptonButton5 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonLabel21 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents ImageSlider4 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents khLogin As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents tbOldPass As ComponentFactory.Krypton.Toolkit.KryptonTextBox
+    Friend WithEvents tbNewPass As ComponentFactory.Krypton.Toolkit.KryptonTextBox
+    Friend WithEvents tbNewPass2 As ComponentFactory.Krypton.Toolkit.KryptonTextBox
+    Friend WithEvents panZměnaHesla As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents KryptonButton14 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonLabel37 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonButton13 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonLabel36 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents ImageSlider7 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents KryptonHeader10 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents KryptonGroup9 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents KryptonHeader12 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents KryptonGroup8 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents lblPbClose As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblPbPassword As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblPbUsername As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents pbExit As ComponentFactory.Krypton.Toolkit.KryptonTrackBar
+    Friend WithEvents pbHeslo As ComponentFactory.Krypton.Toolkit.KryptonTrackBar
+    Friend WithEvents KryptonLabel31 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel34 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel35 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel38 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents pbJméno As ComponentFactory.Krypton.Toolkit.KryptonTrackBar
+    Friend WithEvents chbMaskovatNašeptávání As ComponentFactory.Krypton.Toolkit.KryptonCheckBox
+    Friend WithEvents KryptonLabel39 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonHeader11 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents KryptonButton15 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonBorderEdge6 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
+    Friend WithEvents KryptonButton17 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonButton16 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents lblNašepMasko As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel42 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+End Class

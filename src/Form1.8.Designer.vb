@@ -1,0 +1,57 @@
+Partial Class Form1
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+    Friend WithEvents KryptonGroup12 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents KryptonHeader16 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents chbAutoBackUp As ComponentFactory.Krypton.Toolkit.KryptonCheckBox
+    Friend WithEvents lblMnohoZáloh As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lbListZáloh As ComponentFactory.Krypton.Toolkit.KryptonListBox
+    Friend WithEvents KryptonLinkLabel4 As ComponentFactory.Krypton.Toolkit.KryptonLinkLabel
+    Friend WithEvents KryptonLabel48 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonGroup13 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents KryptonHeader17 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents KryptonButton29 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonButton30 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents KryptonGroup14 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents KryptonButton31 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonRadioButton2 As ComponentFactory.Krypton.Toolkit.KryptonRadioButton
+    Friend WithEvents rbVýchozí As ComponentFactory.Krypton.Toolkit.KryptonRadioButton
+    Friend WithEvents KryptonLabel51 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel52 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblAktualPath As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents tbNewPath As ComponentFactory.Krypton.Toolkit.KryptonTextBox
+    Friend WithEvents KryptonHeader18 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents FolderBrowserDialog1 As System.Windows.Forms.FolderBrowserDialog
+    Friend WithEvents KryptonButton32 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonBorderEdge9 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
+    Friend WithEvents KryptonButton34 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonButton33 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents ButtonSpecAny2 As ComponentFactory.Krypton.Toolkit.ButtonSpecAny
+    Friend WithEvents panPassOdemknutí As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents tbPassOdemknutí As ComponentFactory.Krypton.Toolkit.KryptonTextBox
+    Friend WithEvents KryptonButton35 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonLabel55 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents ImageSlider8 As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents KryptonHeader19 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents KryptonButton36 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonButton37 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonLabel57 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents btnOdstraňteZálohy As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblPočetZáloh As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonBorderEdge10 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
+    Friend WithEvents KryptonLabel59 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel58 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonButton39 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonButton38 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonLabel62 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel61 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel60 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents HbtnMaskovat As ComponentFactory.Krypton.Toolkit.ButtonSpecAny
+    Friend WithEvents KryptonLinkLabel7 As ComponentFactory.Krypton.Toolkit.KryptonLinkLabel
+    Friend WithEvents KryptonLinkLabel6 As ComponentFactory.Krypton.Toolkit.KryptonLinkLabel
+    Friend WithEvents KryptonLinkLabel5 As ComponentFactory.Krypton.Toolkit.KryptonLinkLabel
+    Friend WithEvents KryptonButton9 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonLabel29 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+End Class

@@ -1,0 +1,54 @@
+Partial Class Form1
+    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
+
+    Friend WithEvents KryptonLinkLabel8 As ComponentFactory.Krypton.Toolkit.KryptonLinkLabel
+    Friend WithEvents btnGenerovat As ComponentFactory.Krypton.Toolkit.KryptonLinkLabel
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents KryptonLinkLabel9 As ComponentFactory.Krypton.Toolkit.KryptonLinkLabel
+    Friend WithEvents KryptonBorderEdge4 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
+    Friend WithEvents KryptonBorderEdge5 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
+    Friend WithEvents KryptonButton10 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonButton40 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonBorderEdge11 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
+    Friend WithEvents KryptonButton27 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonButton28 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonBorderEdge12 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
+    Friend WithEvents KryptonBorderEdge13 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
+    Friend WithEvents KryptonBorderEdge14 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
+    Friend WithEvents KryptonButton3 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonLabel54 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonLabel63 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonBorderEdge15 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
+    Friend WithEvents KryptonGroup16 As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents KryptonBorderEdge16 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
+    Friend WithEvents panVolbaPozadí As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents cbLayouts As ComponentFactory.Krypton.Toolkit.KryptonComboBox
+    Friend WithEvents lblVP01 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonHeader20 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents btnVP02 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents btnVP01 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents btnVyřešit As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents SlideAktivace As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents KryptonLabel2 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents SlideAktualizace As DevExpress.XtraEditors.Controls.ImageSlider
+    Friend WithEvents KryptonLabel3 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonHeader1 As ComponentFactory.Krypton.Toolkit.KryptonHeader
+    Friend WithEvents ButtonSpecAny1 As ComponentFactory.Krypton.Toolkit.ButtonSpecAny
+    Friend WithEvents lblVP03 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents tbUrlLayout As ComponentFactory.Krypton.Toolkit.KryptonTextBox
+    Friend WithEvents btnVP00 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents lblVP04 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents lblVP02 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents KryptonBorderEdge17 As ComponentFactory.Krypton.Toolkit.KryptonBorderEdge
+    Friend WithEvents PictureBox2 As ComponentFactory.Krypton.Toolkit.KryptonPanel
+    Friend WithEvents KryptonLabel56 As ComponentFactory.Krypton.Toolkit.KryptonLabel
+    Friend WithEvents TopPanel As ComponentFactory.Krypton.Toolkit.KryptonGroup
+    Friend WithEvents btnTop1 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents KryptonLinkLabel15 As ComponentFactory.Krypton.Toolkit.KryptonLinkLabel
+    Friend WithEvents KryptonLinkLabel11 As ComponentFactory.Krypton.Toolkit.KryptonLinkLabel
+    Friend WithEvents KryptonLinkLabel10 As ComponentFactory.Krypton.Toolkit.KryptonLinkLabel
+    Friend WithEvents KryptonLinkLabel13 As ComponentFactory.Krypton.Toolkit.KryptonLinkLabel
+    Friend WithEvents KryptonLinkLabel12 As ComponentFactory.Krypton.Toolkit.KryptonLinkLabel
+    Friend WithEvents btnTop9 As ComponentFactory.Krypton.Toolkit.KryptonButton
+    Friend WithEvents btnTop8 As ComponentFactory.Krypton.Toolkit.KryptonButton
+End Class
