@@ -278,7 +278,7 @@ Partial Class Form1
         Me.KryptonButton34.Location = New System.Drawing.Point(314, 183)
         Me.KryptonButton34.Name = "KryptonButton34"
         Me.KryptonButton34.Size = New System.Drawing.Size(113, 25)
-        Me.KryptonButton34.StateCommon.Border.DrawBorders = CType((((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Bottom Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Left) _
+        Me.KryptonButton34.StateCommon.Border.DrawBorders = CType(CType(((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Bottom Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Left) _
             Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Right), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders)
         Me.KryptonButton34.TabIndex = 46
         Me.KryptonButton34.TabStop = False
@@ -291,7 +291,7 @@ Partial Class Form1
         Me.KryptonButton33.Location = New System.Drawing.Point(314, 157)
         Me.KryptonButton33.Name = "KryptonButton33"
         Me.KryptonButton33.Size = New System.Drawing.Size(113, 25)
-        Me.KryptonButton33.StateCommon.Border.DrawBorders = CType((((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Top Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Left) _
+        Me.KryptonButton33.StateCommon.Border.DrawBorders = CType(CType(((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Top Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Left) _
             Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Right), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders)
         Me.KryptonButton33.TabIndex = 45
         Me.KryptonButton33.TabStop = False
@@ -506,7 +506,7 @@ Partial Class Form1
         Me.KryptonButton27.Location = New System.Drawing.Point(251, 354)
         Me.KryptonButton27.Name = "KryptonButton27"
         Me.KryptonButton27.Size = New System.Drawing.Size(148, 25)
-        Me.KryptonButton27.StateCommon.Border.DrawBorders = CType((((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Bottom Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Left) _
+        Me.KryptonButton27.StateCommon.Border.DrawBorders = CType(CType(((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Bottom Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Left) _
             Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Right), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders)
         Me.KryptonButton27.TabIndex = 52
         Me.KryptonButton27.TabStop = False
@@ -518,7 +518,7 @@ Partial Class Form1
         Me.KryptonButton28.Location = New System.Drawing.Point(251, 328)
         Me.KryptonButton28.Name = "KryptonButton28"
         Me.KryptonButton28.Size = New System.Drawing.Size(148, 25)
-        Me.KryptonButton28.StateCommon.Border.DrawBorders = CType((((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Top Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Left) _
+        Me.KryptonButton28.StateCommon.Border.DrawBorders = CType(CType(((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Top Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Left) _
             Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Right), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders)
         Me.KryptonButton28.TabIndex = 51
         Me.KryptonButton28.TabStop = False
@@ -538,7 +538,7 @@ Partial Class Form1
         Me.KryptonButton10.Location = New System.Drawing.Point(251, 106)
         Me.KryptonButton10.Name = "KryptonButton10"
         Me.KryptonButton10.Size = New System.Drawing.Size(148, 25)
-        Me.KryptonButton10.StateCommon.Border.DrawBorders = CType((((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Bottom Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Left) _
+        Me.KryptonButton10.StateCommon.Border.DrawBorders = CType(CType(((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Bottom Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Left) _
             Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Right), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders)
         Me.KryptonButton10.TabIndex = 49
         Me.KryptonButton10.TabStop = False
@@ -549,7 +549,7 @@ Partial Class Form1
         Me.KryptonButton40.Location = New System.Drawing.Point(251, 80)
         Me.KryptonButton40.Name = "KryptonButton40"
         Me.KryptonButton40.Size = New System.Drawing.Size(148, 25)
-        Me.KryptonButton40.StateCommon.Border.DrawBorders = CType((((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Top Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Left) _
+        Me.KryptonButton40.StateCommon.Border.DrawBorders = CType(CType(((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Top Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Left) _
             Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Right), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders)
         Me.KryptonButton40.TabIndex = 48
         Me.KryptonButton40.TabStop = False
