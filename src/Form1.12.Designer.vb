@@ -421,8 +421,8 @@ Partial Class Form1
         Me.chbSpecMalPis.Size = New System.Drawing.Size(140, 20)
         Me.chbSpecMalPis.TabIndex = 10
         Me.chbSpecMalPis.TabStop = False
-        Me.chbSpecMalPis.Text = "Česká malá písmena"
-        Me.chbSpecMalPis.Values.Text = "Česká malá písmena"
+        Me.chbSpecMalPis.Text = "Speciální malá písmena"
+        Me.chbSpecMalPis.Values.Text = "Speciální malá písmena"
         '
         'tbDélkaHesla
         '
