@@ -88,8 +88,7 @@ Partial Public Class Form1
     Private Sub Přihlásit(k As Byte())
         klíč = k
         záznamy = NačístZáznamy(inipass, k)
-        Dim poznámka = Dešifrovat(inipass.ReadString(OddílSouboru, "Poznámka", ""), k)
-        If poznámka.StartsWith("{\rtf") Then rtbBox.Rtf = poznámka Else rtbBox.Text = poznámka
+        rtbBox.Text = Dešifrovat(inipass.ReadString(OddílSouboru, "Poznámka", ""), k)
         OtevřenaSoukromáPoznámka = True
         saveNowChanges.Values.Text = "0"
         panHesloVstup.Visible = False
@@ -498,7 +497,7 @@ Partial Public Class Form1
 
 #Region "Stránka 3: nástroje"
     Private Sub KryptonButton24_Click(sender As Object, e As EventArgs) Handles KryptonButton24.Click
-        inipass.Write(OddílSouboru, "Poznámka", Zašifrovat(rtbBox.Rtf, klíč))
+        inipass.Write(OddílSouboru, "Poznámka", Zašifrovat(rtbBox.Text, klíč))
     End Sub
 
     Private Sub KryptonColorButton1_SelectedColorChanged(sender As Object, e As EventArgs) Handles KryptonColorButton1.SelectedColorChanged
@@ -511,11 +510,19 @@ Partial Public Class Form1
     End Sub
 
     Private Sub KryptonButton22_Click(sender As Object, e As EventArgs) Handles KryptonButton22.Click
-        PrintPreviewDialog1.ShowDialog()
+        Try
+            PrintPreviewDialog1.ShowDialog()
+        Catch ex As Printing.InvalidPrinterException
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+        End Try
     End Sub
 
     Private Sub KryptonButton23_Click(sender As Object, e As EventArgs) Handles KryptonButton23.Click
-        If PrintDialog1.ShowDialog() = DialogResult.OK Then PrintDocument1.Print()
+        Try
+            If PrintDialog1.ShowDialog() = DialogResult.OK Then PrintDocument1.Print()
+        Catch ex As Printing.InvalidPrinterException
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+        End Try
     End Sub
 
     Private Sub PrintDocument1_BeginPrint(sender As Object, e As Printing.PrintEventArgs) Handles PrintDocument1.BeginPrint

@@ -1,16 +1,44 @@
+Imports System.IO
 Imports Xunit
 
 Public Class ZacatekTests
     <Fact>
-    Public Sub Okno_MáSedmStránek()
+    Public Sub Start_ČeskyBezZnačekAVytvořeníHesla()
         NaFormuláři(Sub(f)
                         Assert.Equal(7, f.XtraTabControl1.TabPages.Count)
-                        Dim t = Dialogy(Sub() f.KryptonButton7.PerformClick())
-                        Console.WriteLine("MSG: " & String.Join("|", t))
-                        f.tbNewPassFile.Text = "a" : f.tbNewPass2File.Text = "a"
-                        f.KryptonButton7.PerformClick()
-                        Dim n = Dialogy(Sub() f.KryptonButton16.PerformClick(), "abc")
-                        Console.WriteLine("IB: " & String.Join("|", n) & " title=" & f.tbTitle.Values.Text)
+                        Assert.Equal("Přihlášení", f.XtraTabPage1.Text)
+                        Assert.DoesNotContain(Texty(f), Function(t) t.Contains("LangError_"))
+                        Assert.True(f.panVytvořeníHesla.Visible)
+                        Assert.False(f.panHesloVstup.Visible)
+                        Assert.False(f.XtraTabPage2.PageEnabled Or f.XtraTabPage3.PageEnabled Or f.XtraTabPage5.PageEnabled)
+                        Assert.Equal(DirectCast({"CZ", "EN"}, Object()), f.languague.Items.Cast(Of Object)().ToArray())
                     End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub Angličtina_BezZnačekAPlatíPoRestartu()
+        NaFormuláři(Sub(f)
+                        f.languague.SelectedItem = "EN"
+                        Assert.Equal("Login", f.XtraTabPage1.Text)
+                        Assert.Equal("Create", f.KryptonButton7.Text)
+                        Assert.DoesNotContain(Texty(f), Function(t) t.Contains("LangError_"))
+                    End Sub)
+        NaFormuláři(Sub(f) Assert.Equal("Login", f.XtraTabPage1.Text), zachovatData:=True)
+    End Sub
+
+    <Fact>
+    Public Sub ChybějícíKlíč_UkážeSvouZnačku()
+        Dim soubor = Path.Combine(Složka, "Lang.ini")
+        Dim původní = File.ReadAllText(soubor)
+        File.AppendAllText(soubor, "[XX]" & vbLf & "XtraTabPage1.text=Vstup" & vbLf)
+        Try
+            NaFormuláři(Sub(f)
+                            f.languague.SelectedItem = "XX"
+                            Assert.Equal("Vstup", f.XtraTabPage1.Text)
+                            Assert.Equal("LangError_10134", f.KryptonButton7.Text)
+                        End Sub)
+        Finally
+            File.WriteAllText(soubor, původní)
+        End Try
     End Sub
 End Class
