@@ -385,6 +385,11 @@ Partial Public Class Form1
     End Sub
 
     Private Sub KryptonButton3_Click(sender As Object, e As EventArgs) Handles KryptonButton3.Click
+        Odhlásit()
+    End Sub
+
+    'Záznamy opustí paměť i okna, stránky se zamknou a ukáže se přihlášení
+    Private Sub Odhlásit()
         záznamy.Clear()
         klíč = Nothing
         tbTitle.Values.Text = "" : tbUsername.Text = "" : tbPassword.Text = "" : tbPassword2.Text = "" : tbUrl.Text = "" : tbComment.Text = ""
@@ -694,7 +699,7 @@ Partial Public Class Form1
     Private Sub KryptonButton34_Click(sender As Object, e As EventArgs) Handles KryptonButton34.Click
         ini.Write("Nastavení", "Složka", NováSložka())
         UkázatVarováníSložky(False)
-        KryptonButton3.PerformClick()
+        Odhlásit()
         NastavitSložku(NováSložka())
     End Sub
 
@@ -732,7 +737,7 @@ Partial Public Class Form1
         Directory.CreateDirectory(SložkaZáloh())
         Using zip As New ZipFile
             zip.AddFile(CestaKHeslům, "")
-            zip.Save(Path.Combine(SložkaZáloh(), "Záloha_" & DateTime.Now.ToString("yyyyMMdd_HHmmss_fff") & ".zip"))
+            zip.Save(Path.Combine(SložkaZáloh(), "Záloha_" & DateTime.Now.ToString("yyyyMMdd_HHmmss_fffffff") & ".zip"))
         End Using
         NačístZálohy()
     End Sub
@@ -746,7 +751,7 @@ Partial Public Class Form1
         Using zip = ZipFile.Read(Path.Combine(SložkaZáloh(), CStr(lbListZáloh.SelectedItem))), soubor = File.Create(CestaKHeslům)
             zip.Entries.First().Extract(soubor)
         End Using
-        KryptonButton3.PerformClick()
+        Odhlásit()
     End Sub
 
     Private Sub KryptonButton28_Click(sender As Object, e As EventArgs) Handles KryptonButton28.Click
@@ -789,8 +794,8 @@ Partial Public Class Form1
     End Sub
 
     Private Sub btnVP01_Click(sender As Object, e As EventArgs) Handles btnVP01.Click
-        If cbLayouts.SelectedItem Is Nothing Then Return
-        ini.Write("Nastavení", "Styl", CStr(cbLayouts.SelectedItem))
+        If cbLayouts.Text = "" Then Return
+        ini.Write("Nastavení", "Styl", cbLayouts.Text)
         NačístStyly()
     End Sub
 

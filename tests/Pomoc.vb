@@ -131,3 +131,21 @@ Friend Module Kroky
         Return Všechny(f).SelectMany(Function(c) {c.Text, f.ToolTip1.GetToolTip(c)})
     End Function
 End Module
+
+''' <summary>Stand-in server ze stubs/ na vlastním portu po dobu testu.</summary>
+Friend Class StandInServer
+    Implements IDisposable
+    Private ReadOnly proces As Process
+    Public ReadOnly Adresa As String
+
+    Public Sub New(port As Integer)
+        Adresa = "http://127.0.0.1:" & port & "/"
+        proces = Process.Start(New ProcessStartInfo("mono", """" & IO.Path.Combine(Složka, "..", "..", "..", "..", "stubs", "Server", "bin", "Debug", "net48", "Server.exe") & """ " & port) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        proces.StandardOutput.ReadLine()
+    End Sub
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        proces.Kill()
+        proces.WaitForExit()
+    End Sub
+End Class

@@ -20,6 +20,7 @@ Public Class ZaznamyTests
                         Assert.Equal("petr", f.tbUsername.Text)
                         Dialogy(Sub() Klik(f.KryptonButton37), "Ano")
                         Assert.Equal({"Web"}, f.lbZáznamy.Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text).ToArray())
+                        f.XtraTabControl1.SelectedTabPage = f.XtraTabPage1
                         Assert.True(f.panHesloProUložení.Visible)
                         Potvrdit(f, "h")
                         Assert.Same(f.XtraTabPage2, f.XtraTabControl1.SelectedTabPage)
