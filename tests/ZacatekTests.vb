@@ -16,6 +16,15 @@ Public Class ZacatekTests
     End Sub
 
     <Fact>
+    Public Sub Návrh_KaždýPrvekMáKontejner()
+        NaFormuláři(Sub(f)
+                        Dim prvky = GetType(Gold_PassCage.Form1).GetFields(Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Select(Function(p) TryCast(p.GetValue(f), Control)).Where(Function(c) c IsNot Nothing AndAlso Not TypeOf c Is Form).ToList()
+                        Assert.True(prvky.Count > 300)
+                        Assert.Empty(prvky.Where(Function(c) c.Parent Is Nothing).Select(Function(c) c.Name))
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub Angličtina_BezZnačekAPlatíPoRestartu()
         NaFormuláři(Sub(f)
                         f.languague.SelectedItem = "EN"
