@@ -751,9 +751,9 @@ Partial Class Form1
         '
         'KryptonGroup16
         '
-        Me.KryptonGroup16.Location = New System.Drawing.Point(203, 36)
+        Me.KryptonGroup16.Location = New System.Drawing.Point(212, 367)
         Me.KryptonGroup16.Name = "KryptonGroup16"
-        Me.KryptonGroup16.Size = New System.Drawing.Size(316, 324)
+        Me.KryptonGroup16.Size = New System.Drawing.Size(160, 40)
         Me.KryptonGroup16.TabIndex = 49
     End Sub
 

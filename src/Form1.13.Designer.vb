@@ -597,7 +597,7 @@ Partial Class Form1
         '
         'panStavProgramu
         '
-        Me.panStavProgramu.Location = New System.Drawing.Point(250, 120)
+        Me.panStavProgramu.Location = New System.Drawing.Point(345, 150)
         Me.panStavProgramu.Name = "panStavProgramu"
         '
         'panStavProgramu.Panel

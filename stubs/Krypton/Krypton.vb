@@ -329,7 +329,6 @@ Namespace ComponentFactory.Krypton.Toolkit
         Public ReadOnly Property Values As ContentValues
         Public Sub New()
             Values = New ContentValues(Me)
-            AutoSize = True
         End Sub
     End Class
 
