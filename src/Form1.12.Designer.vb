@@ -163,7 +163,7 @@ Partial Class Form1
         Me.KryptonLabel46.Name = "KryptonLabel46"
         Me.KryptonLabel46.Size = New System.Drawing.Size(358, 20)
         Me.KryptonLabel46.TabIndex = 2
-        Me.KryptonLabel46.Values.Text = "Oblíbené kategorie se ukazují na stránkách 1 až 7 seznamu záznamů"
+        Me.KryptonLabel46.Values.Text = "Kategorie se ukážou na stránkách 1 až 7 záznamů"
         '
         'KryptonLabel44
         '

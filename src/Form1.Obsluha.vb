@@ -483,6 +483,7 @@ Partial Public Class Form1
         lblNašeptČasy.Values.Text = String.Format("{0} s; {1} s; {2} s", pbJméno.Value, pbHeslo.Value, pbExit.Value)
         lblNašepMasko.Values.Text = If(chbMaskovatNašeptávání.Checked, "Maskování: zapnuto", "Maskování: vypnuto")
         KryptonLabel42.Values.Text = "Našeptávání: " & RychlýVýběr
+        TabAutologinBrowser.Visible = False
         KryptonLabel42.Visible = True : lblNašeptČasy.Visible = True : lblNašepMasko.Visible = True
         timNašeptávání.Start()
     End Sub
@@ -634,6 +635,7 @@ Partial Public Class Form1
             Clipboard.Clear()
             timNašeptávání.Stop()
             KryptonLabel42.Visible = False : lblNašeptČasy.Visible = False : lblNašepMasko.Visible = False
+            TabAutologinBrowser.Visible = True
         End If
     End Sub
 #End Region
