@@ -371,14 +371,19 @@ Partial Public Class Form1
         pbSílaHesla.Position = Math.Min(100, tbPassword.Text.Length * 4 + If(tbPassword.Text = "", 0, druhy * 15))
     End Sub
 
-    Private Sub KryptonButton2_Click(sender As Object, e As EventArgs) Handles KryptonButton2.Click
-        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Return
-        Dim soubor As New workIni.IniReader(OpenFileDialog1.FileName)
+    ''' <summary>Soubor .gpc z OpenFileDialog1 a jeho klíč po zadání hesla; zrušení nebo špatné heslo: Nothing.</summary>
+    Private Function VybratSoubor(ByRef soubor As workIni.IniReader) As Byte()
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Return Nothing
+        soubor = New workIni.IniReader(OpenFileDialog1.FileName)
         Dim k = OvěřitHeslo(soubor, InputBox("Heslo k souboru " & OpenFileDialog1.FileName & ":", Text))
-        If k Is Nothing Then
-            MsgBox("Nesprávné heslo.", MsgBoxStyle.Exclamation)
-            Return
-        End If
+        If k Is Nothing Then MsgBox("Nesprávné heslo.", MsgBoxStyle.Exclamation)
+        Return k
+    End Function
+
+    Private Sub KryptonButton2_Click(sender As Object, e As EventArgs) Handles KryptonButton2.Click
+        Dim soubor As workIni.IniReader = Nothing
+        Dim k = VybratSoubor(soubor)
+        If k Is Nothing Then Return
         CestaKHeslům = OpenFileDialog1.FileName
         inipass = soubor
         Přihlásit(k)
@@ -710,13 +715,9 @@ Partial Public Class Form1
     End Sub
 
     Private Sub KryptonButton29_Click(sender As Object, e As EventArgs) Handles KryptonButton29.Click
-        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then Return
-        Dim soubor As New workIni.IniReader(OpenFileDialog1.FileName)
-        Dim k = OvěřitHeslo(soubor, InputBox("Heslo k souboru " & OpenFileDialog1.FileName & ":", Text))
-        If k Is Nothing Then
-            MsgBox("Nesprávné heslo.", MsgBoxStyle.Exclamation)
-            Return
-        End If
+        Dim soubor As workIni.IniReader = Nothing
+        Dim k = VybratSoubor(soubor)
+        If k Is Nothing Then Return
         Dim nové = NačístZáznamy(soubor, k).Where(Function(z) Not záznamy.ContainsKey(z.Key)).ToList()
         For Each z In nové
             záznamy(z.Key) = z.Value

@@ -66,7 +66,7 @@ Public Class ZabezpeceniTests
     End Sub
 
     <Fact>
-    Public Sub ExportImport_PřidáJenNovéNázvyAŠpatnéHesloOdmítne()
+    Public Sub ExportImportJinýSoubor_PřidáJenNovéNázvyAŠpatnéHesloOdmítne()
         Dim export = Path.Combine(NováSložka("export"), "export.gpc")
         NaFormuláři(Sub(f)
                         Vytvořit(f, "prvni")
@@ -88,6 +88,9 @@ Public Class ZabezpeceniTests
                         Assert.Equal({"Banka", "Pošta"}, tituly.OrderBy(Function(t) t).ToArray())
                         f.lbZáznamy.SelectedNode = f.lbZáznamy.Nodes(1).Nodes(0)
                         Assert.Equal("jiny", f.tbUsername.Text)
+                        Dialogy(Sub() Klik(f.KryptonButton2), export, "prvni")
+                        f.lbZáznamy.SelectedNode = f.lbZáznamy.Nodes(1).Nodes(0)
+                        Assert.Equal("jan", f.tbUsername.Text)
                     End Sub)
     End Sub
 
