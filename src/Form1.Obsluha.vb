@@ -517,7 +517,11 @@ Partial Public Class Form1
 
     Private Sub KryptonButton20_Click(sender As Object, e As EventArgs) Handles KryptonButton20.Click
         PageSetupDialog1.Document = PrintDocument1
-        PageSetupDialog1.ShowDialog()
+        Try
+            PageSetupDialog1.ShowDialog()
+        Catch ex As Printing.InvalidPrinterException
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
+        End Try
     End Sub
 
     Private Sub KryptonButton22_Click(sender As Object, e As EventArgs) Handles KryptonButton22.Click

@@ -150,12 +150,7 @@ Namespace ComponentFactory.Krypton.Toolkit
         End Sub
         Public Property GlobalPalette As KryptonPalette
         Public Property GlobalPaletteMode As PaletteModeManager
-        Public Shared ReadOnly Property Strings As New GlobalStrings
-        Public ReadOnly Property GlobalStrings As GlobalStrings
-            Get
-                Return Strings
-            End Get
-        End Property
+        Public ReadOnly Property GlobalStrings As New GlobalStrings
     End Class
 #End Region
 
