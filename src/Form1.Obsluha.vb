@@ -294,6 +294,7 @@ Partial Public Class Form1
         If název Is Nothing Then Return
         záznamy(název) = záznamy(starý)
         záznamy.Remove(starý)
+        PřejmenovatVRychlémPřístupu(starý, název)
         ZapočístZměnu()
         ZobrazitZáznam(název)
     End Sub
@@ -302,6 +303,7 @@ Partial Public Class Form1
         Dim název = VybranýZáznam()
         If název Is Nothing OrElse MsgBox("Odstranit záznam " & název & "?", MsgBoxStyle.YesNo Or MsgBoxStyle.Question) <> MsgBoxResult.Yes Then Return
         záznamy.Remove(název)
+        PřejmenovatVRychlémPřístupu(název, "")
         tbTitle.Values.Text = "" : tbUsername.Text = "" : tbPassword.Text = "" : tbPassword2.Text = "" : tbUrl.Text = "" : tbComment.Text = ""
         ZapočístZměnu()
     End Sub
@@ -386,6 +388,8 @@ Partial Public Class Form1
         If k Is Nothing Then Return
         CestaKHeslům = OpenFileDialog1.FileName
         inipass = soubor
+        lblAktualPath.Values.Text = Path.GetDirectoryName(CestaKHeslům)
+        NačístZálohy()
         Přihlásit(k)
     End Sub
 
@@ -395,6 +399,7 @@ Partial Public Class Form1
 
     'Záznamy opustí paměť i okna, stránky se zamknou a ukáže se přihlášení
     Private Sub Odhlásit()
+        UkončitNašeptávání()
         záznamy.Clear()
         klíč = Nothing
         tbTitle.Values.Text = "" : tbUsername.Text = "" : tbPassword.Text = "" : tbPassword2.Text = "" : tbUrl.Text = "" : tbComment.Text = ""
@@ -437,11 +442,17 @@ Partial Public Class Form1
     End Sub
 
     Private Sub KryptonButton36_Click(sender As Object, e As EventArgs) Handles KryptonButton36.Click
-        For Each b In Enumerable.Range(1, 9).Select(AddressOf RychláTlačítka).Where(Function(t) t.Values.Text <> "" AndAlso t.Values.Text = VybranýZáznam())
-            ini.Write("RychlýPřístup", b.Name.Replace("btn", ""), "")
-            b.Values.Text = ""
-        Next
+        PřejmenovatVRychlémPřístupu(VybranýZáznam(), "")
         TopPanel.Visible = False
+    End Sub
+
+    'Místa rychlého přístupu se záznamem starý dostanou název nový ("" je vyprázdní); TopPanel toho záznamu se skryje
+    Private Sub PřejmenovatVRychlémPřístupu(starý As String, nový As String)
+        For Each b In Enumerable.Range(1, 9).Select(AddressOf RychláTlačítka).Where(Function(t) t.Values.Text <> "" AndAlso t.Values.Text = starý)
+            ini.Write("RychlýPřístup", b.Name.Replace("btn", ""), nový)
+            b.Values.Text = nový
+        Next
+        If RychlýVýběr = starý Then TopPanel.Visible = False
     End Sub
 
     Private Sub lbZáznamy_ItemDrag(sender As Object, e As ItemDragEventArgs) Handles lbZáznamy.ItemDrag
@@ -642,10 +653,15 @@ Partial Public Class Form1
             KryptonLabel42.Values.Text = "Heslo ve schránce: " & maska(NotifyJmenoAHeslo(1))
         ElseIf našeptávacíHodnota >= pbJméno.Value + pbHeslo.Value + pbExit.Value Then
             Clipboard.Clear()
-            timNašeptávání.Stop()
-            KryptonLabel42.Visible = False : lblNašeptČasy.Visible = False : lblNašepMasko.Visible = False
-            TabAutologinBrowser.Visible = True
+            UkončitNašeptávání()
         End If
+    End Sub
+
+    Private Sub UkončitNašeptávání()
+        timNašeptávání.Stop()
+        NotifyJmenoAHeslo = Nothing
+        KryptonLabel42.Visible = False : lblNašeptČasy.Visible = False : lblNašepMasko.Visible = False
+        TabAutologinBrowser.Visible = True
     End Sub
 #End Region
 

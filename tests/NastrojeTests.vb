@@ -117,4 +117,20 @@ Public Class NastrojeTests
                         Assert.False(f.KryptonLabel42.Visible)
                     End Sub, zachovatData:=True)
     End Sub
+
+    <Fact>
+    Public Sub Našeptávání_OdhlášeníHoUkončí()
+        NaFormuláři(Sub(f)
+                        Vytvořit(f, "h")
+                        Záznam(f, "Pošta", "jan", "p1", "Web")
+                        Klik(f.KryptonButton9)
+                        Klik(f.btnTop1)
+                        Dialogy(Sub() KlikOdkaz(f.KryptonLinkLabel11))
+                        Klik(f.KryptonButton3)
+                        Assert.False(f.timNašeptávání.Enabled)
+                        Přihlásit(f, "h")
+                        Assert.False(f.KryptonLabel42.Visible)
+                        Assert.True(f.TabAutologinBrowser.Visible)
+                    End Sub)
+    End Sub
 End Class

@@ -123,4 +123,19 @@ Public Class ZabezpeceniTests
                         Assert.False(f.lblMnohoZáloh.Visible)
                     End Sub)
     End Sub
+
+    <Fact>
+    Public Sub JinýSoubor_UkážeSvouSložkuASvéZálohy()
+        Dim jiná = NováSložka("jiny")
+        NaFormuláři(Sub(f)
+                        Vytvořit(f, "h")
+                        Záznam(f, "Pošta", "jan", "p1", "Web")
+                        Potvrdit(f, "h")
+                        Assert.Equal(1, f.lbListZáloh.Items.Count)
+                        File.Copy(Path.Combine(Složka, "Hesla.gpc"), Path.Combine(jiná, "Hesla.gpc"))
+                        Dialogy(Sub() Klik(f.KryptonButton2), Path.Combine(jiná, "Hesla.gpc"), "h")
+                        Assert.Equal(jiná, f.lblAktualPath.Text)
+                        Assert.Equal(0, f.lbListZáloh.Items.Count)
+                    End Sub)
+    End Sub
 End Class

@@ -102,4 +102,22 @@ Public Class ZaznamyTests
                         Assert.True(f.panHesloVstup.Visible)
                     End Sub)
     End Sub
+
+    <Fact>
+    Public Sub RychlýPřístup_SledujePřejmenováníASmazáníZáznamu()
+        NaFormuláři(Sub(f)
+                        Vytvořit(f, "h")
+                        Záznam(f, "Pošta", "jan", "p1", "Web")
+                        Klik(f.KryptonButton9)
+                        Klik(f.btnTop1)
+                        Dialogy(Sub() Klik(Prvek(Of Button)(f, "KryptonButton12")), "E-mail")
+                        Assert.Equal("E-mail", f.btnTop1.Text)
+                        Assert.False(f.TopPanel.Visible)
+                        Klik(f.btnTop1)
+                        Assert.True(f.TopPanel.Visible)
+                        Dialogy(Sub() Klik(f.KryptonButton37), "Ano")
+                        Assert.Equal("", f.btnTop1.Text)
+                        Assert.False(f.TopPanel.Visible)
+                    End Sub)
+    End Sub
 End Class
