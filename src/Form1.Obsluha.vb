@@ -171,11 +171,12 @@ Partial Public Class Form1
     End Sub
 
     Private Sub KryptonButton8_Click(sender As Object, e As EventArgs) Handles KryptonButton8.Click
-        If OvěřitHeslo(inipass, tbPassSave.Text) Is Nothing Then
+        Dim k = OvěřitHeslo(inipass, tbPassSave.Text)
+        If k Is Nothing Then
             MsgBox("Nesprávné heslo.", MsgBoxStyle.Exclamation)
             Return
         End If
-        UložitSoubor(tbPassSave.Text, záznamy, Dešifrovat(inipass.ReadString(OddílSouboru, "Poznámka", ""), OvěřitHeslo(inipass, tbPassSave.Text)))
+        UložitSoubor(tbPassSave.Text, záznamy, Dešifrovat(inipass.ReadString(OddílSouboru, "Poznámka", ""), k))
         tbPassSave.Text = ""
         If chbAutoBackUp.Checked Then VytvořitZálohu()
         saveNowChanges.Values.Text = "0"
@@ -184,12 +185,12 @@ Partial Public Class Form1
     End Sub
 
     Private Sub KryptonButton13_Click(sender As Object, e As EventArgs) Handles KryptonButton13.Click
-        If OvěřitHeslo(inipass, tbOldPass.Text) Is Nothing Then
+        Dim k = OvěřitHeslo(inipass, tbOldPass.Text)
+        If k Is Nothing Then
             MsgBox("Původní heslo není správné.", MsgBoxStyle.Exclamation)
         ElseIf tbNewPass.Text = "" OrElse tbNewPass.Text <> tbNewPass2.Text Then
             MsgBox("Zadejte nové heslo dvakrát stejně.", MsgBoxStyle.Exclamation)
         Else
-            Dim k = OvěřitHeslo(inipass, tbOldPass.Text)
             UložitSoubor(tbNewPass.Text, NačístZáznamy(inipass, k), Dešifrovat(inipass.ReadString(OddílSouboru, "Poznámka", ""), k))
             tbOldPass.Text = "" : tbNewPass.Text = "" : tbNewPass2.Text = ""
             panZměnaHesla.Visible = False
@@ -864,10 +865,7 @@ Partial Public Class Form1
     Private Sub btnUložitKlíč_Click(sender As Object, e As EventArgs) Handles btnUložitKlíč.Click
         Try
             If New MailAddress(tbActOverMail.Text).Address <> tbActOverMail.Text Then Throw New FormatException()
-        Catch ex As FormatException
-            lblOnlineAktivace.Values.Text = "Zadejte platný e-mail."
-            Return
-        Catch ex As ArgumentException
+        Catch ex As Exception When TypeOf ex Is FormatException OrElse TypeOf ex Is ArgumentException
             lblOnlineAktivace.Values.Text = "Zadejte platný e-mail."
             Return
         End Try
