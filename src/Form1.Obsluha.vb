@@ -387,6 +387,7 @@ Partial Public Class Form1
         Dim soubor As workIni.IniReader = Nothing
         Dim k = VybratSoubor(soubor)
         If k Is Nothing Then Return
+        Odhlásit()
         CestaKHeslům = OpenFileDialog1.FileName
         inipass = soubor
         lblAktualPath.Values.Text = Path.GetDirectoryName(CestaKHeslům)
@@ -405,6 +406,7 @@ Partial Public Class Form1
         klíč = Nothing
         tbTitle.Values.Text = "" : tbUsername.Text = "" : tbPassword.Text = "" : tbPassword2.Text = "" : tbUrl.Text = "" : tbComment.Text = ""
         rtbBox.Clear()
+        TopPanel.Visible = False : lbSearch.Items.Clear() : btnSearchend_Click(Nothing, EventArgs.Empty)
         OtevřenaSoukromáPoznámka = False
         ObnovitSeznamy()
         panHesloProUložení.Visible = False

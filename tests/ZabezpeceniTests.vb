@@ -105,9 +105,12 @@ Public Class ZabezpeceniTests
                         f.chbAutoBackUp.Checked = False
                         Potvrdit(f, "h")
                         Assert.Equal(1, f.lbListZáloh.Items.Count)
+                        Klik(f.KryptonButton9)
+                        Klik(f.btnTop1)
                         f.lbListZáloh.SelectedIndex = 0
                         Klik(f.KryptonButton10)
                         Přihlásit(f, "h")
+                        Assert.False(f.TopPanel.Visible)
                         Assert.Equal({"Web"}, f.lbZáznamy.Nodes.Cast(Of TreeNode)().Select(Function(n) n.Text).ToArray())
                         For i = 1 To 10
                             Klik(f.KryptonButton40)
@@ -133,7 +136,10 @@ Public Class ZabezpeceniTests
                         Potvrdit(f, "h")
                         Assert.Equal(1, f.lbListZáloh.Items.Count)
                         File.Copy(Path.Combine(Složka, "Hesla.gpc"), Path.Combine(jiná, "Hesla.gpc"))
+                        KlikOdkaz(f.btnSearch)
                         Dialogy(Sub() Klik(f.KryptonButton2), Path.Combine(jiná, "Hesla.gpc"), "h")
+                        Assert.Equal("", f.tbUsername.Text)
+                        Assert.Empty(f.lbSearch.Items)
                         Assert.Equal(jiná, f.lblAktualPath.Text)
                         Assert.Equal(0, f.lbListZáloh.Items.Count)
                     End Sub)
