@@ -7,29 +7,12 @@ Imports DevExpress.Utils
 Partial Public Class Form1
     Inherits KryptonForm
 
-    ''' <summary>
-    ''' Sets each listed tooltip, caption, tab title and header from Lang.ReadString, passing
-    ''' LangNow first. It writes control properties, so it must run on the form's UI thread. Call it
-    ''' again after LangNow changes. Controls not listed here are never touched, so they keep
-    ''' whatever text they had before the switch.
-    ''' </summary>
     Public Sub LoadLang()
-        ' Tooltips are set through ToolTip1, not a control property, so each call replaces the
-        ' tooltip that button had before. This key and the one for KryptonButton2 are the bare
-        ' control name, unlike the captions below, which add ".Values.text" or ".text".
         ToolTip1.SetToolTip(KryptonButton36, Lang.ReadString(LangNow, "KryptonButton36", "LangError_10334")) 'Obnovit zámek po zadané době
-        ' This key and the next use the msgNNNNN form, and their number equals the LangError_
-        ' marker (10318, 10319). The other two tooltip keys carry no number, and their markers are
-        ' 10334 and 10337.
         ToolTip1.SetToolTip(KryptonButton17, Lang.ReadString(LangNow, "msg10318", "LangError_10318")) 'Nastavit velikost štítu aplikace (zobrazení skrývaní) - (Maskování)
         ToolTip1.SetToolTip(KryptonButton25, Lang.ReadString(LangNow, "msg10319", "LangError_10319")) 'Vyřešit problém s velikostí štítu aplikace (zobrazení skrývaní) - (Maskování)
         ToolTip1.SetToolTip(KryptonButton2, Lang.ReadString(LangNow, "KryptonButton2", "LangError_10337")) 'Otevřít soubor jako seznam
 
-        ' Each call passes a key and a LangError_ marker. No marker appears twice in this method,
-        ' so a marker seen on screen leads back to exactly one line. Keys end in ".Values.text"
-        ' where Values.Text is assigned and ".text" where Text is assigned, always with a
-        ' lowercase t. A language file entry has to use the key string exactly as written here,
-        ' not the property name.
         Me.KryptonLabel37.Values.Text = Lang.ReadString(LangNow, "KryptonLabel37.Values.text", "LangError_10002") 'Sídlo -> Začátek - Vzhled aplikace
         Me.lblVP03.Values.Text = Lang.ReadString(LangNow, "lblVP03.Values.text", "LangError_10003") 'Prázdno
         Me.KryptonLabel26.Values.Text = Lang.ReadString(LangNow, "KryptonLabel26.Values.text", "LangError_10004") 'Počet dní: Sídlo -> Začátek - Verze aplikace
@@ -39,16 +22,9 @@ Partial Public Class Form1
         Me.KryptonLabel52.Values.Text = Lang.ReadString(LangNow, "KryptonLabel52.Values.text", "LangError_10008") 'Obnovit aplikaci vypršela ve tvaru DNÍ (Z důvodů jeli dat omezena - VP04)
         Me.KryptonLabel3.Values.Text = Lang.ReadString(LangNow, "KryptonLabel3.Values.text", "LangError_10009") 'Velikost aplikace: Sídlo -> Začátek - Vzhled aplikace - BARVA
         Me.KryptonColorButton1.Values.Text = Lang.ReadString(LangNow, "KryptonColorButton1.Values.text", "LangError_10010") 'Velikost aplikace: Sídlo -> Začátek - Vzhled aplikace
-        ' Checkboxes get two keys. chbBinarky.text goes to Text, then chbBinarky.Values.text goes
-        ' to Values.Text, in that order. If the control keeps Text and Values.Text as one value,
-        ' the second assignment is the one left on screen. Give both entries the same wording, or
-        ' the shown text depends on this order.
         Me.chbBinarky.Text = Lang.ReadString(LangNow, "chbBinarky.text", "LangError_10011") 'Binární (Sídlo -> Nastavení hesla - VP04)
         Me.chbBinarky.Values.Text = Lang.ReadString(LangNow, "chbBinarky.Values.text", "LangError_10012") 'Binární (Sídlo -> Nastavení hesla - VP04) př.0202222200200111000 
         Me.lblVP04.Values.Text = Lang.ReadString(LangNow, "lblVP04.Values.text", "LangError_10013") 'Prázdno
-        ' This key has non-ASCII letters, and so do hbtnChráněnýRežim, btnOdstraňteZálohy,
-        ' btnUložitKlíč, rbVýchozí, chbMaskovatNašeptávání and HbtnZrušitUpravy. A lookup can only
-        ' match if the language file keeps these characters intact through its encoding.
         Me.lblNašeptČasy.Values.Text = Lang.ReadString(LangNow, "lblNašeptČasy.Values.text", "LangError_10014") '0000|0000|0000|0000|0000
         Me.chbCisla.Text = Lang.ReadString(LangNow, "chbCisla.text", "LangError_10015") 'Číselný systém
         Me.chbCisla.Values.Text = Lang.ReadString(LangNow, "chbCisla.Values.text", "LangError_10016") 'Číselný systém
@@ -57,18 +33,12 @@ Partial Public Class Form1
         Me.KryptonLabel15.Values.Text = Lang.ReadString(LangNow, "KryptonLabel15.Values.text", "LangError_10019") 'Heslo pro obnovení hesla je(bylo) (Sídlo -> Začátek - Šifrování hesla)
         Me.KryptonLabel9.Values.Text = Lang.ReadString(LangNow, "KryptonLabel9.Values.text", "LangError_10020") 'Heslo (Sídlo -> Začátek - Šifrování hesla)
         Me.KryptonLabel62.Values.Text = Lang.ReadString(LangNow, "KryptonLabel62.Values.text", "LangError_10021") 'Text pro nápovědu (Sídlo -> Začátek - Šifrování hesla)
-        ' KryptonLabel49 is set through Text with key "KryptonLabel49.text", not Values.Text. Keep
-        ' the key suffix in step with the property assigned. A ".Values.text" entry in the file is
-        ' not read for this label.
         Me.KryptonLabel49.Text = Lang.ReadString(LangNow, "KryptonLabel49.text", "LangError_10022")
         Me.KryptonButton30.Values.Text = Lang.ReadString(LangNow, "KryptonButton30.Values.text", "LangError_10023") 'Uložit heslo do seznamu (Sídlo -> Začátek - Šifrování hesla)
         Me.KryptonButton18.Values.Text = Lang.ReadString(LangNow, "KryptonButton18.Values.text", "LangError_10024") 'Obnovit zámek po zadané době (VP02 - Sídlo -> Začátek - Akce pro hlavní zámek)
         Me.lblHesloZnovu.Values.Text = Lang.ReadString(LangNow, "lblHesloZnovu.Values.text", "LangError_10026") 'Zadaný text větší než platný a neplatný (Sídlo -> Začátek - Šifrování hesla)
         Me.KryptonLabel24.Values.Text = Lang.ReadString(LangNow, "KryptonLabel24.Values.text", "LangError_10027") 'Od (Sídlo -> Režimy)
         Me.KryptonLabel34.Values.Text = Lang.ReadString(LangNow, "KryptonLabel34.Values.text", "LangError_10028") 'Prázdno
-        ' hbtnChráněnýRežim is cast to ButtonSpec and its Text is set through that type.
-        ' HbtnMaskovat, ButtonSpecAny4 and ButtonSpecAny2 are set the same way. Their keys end in
-        ' ".text" because no Values object is involved.
         CType(Me.hbtnChráněnýRežim, ButtonSpec).Text = Lang.ReadString(LangNow, "hbtnChráněnýRežim.text", "LangError_10029") 'Chráněný režim (Sídlo -> Režimy - VP01)
         Me.KryptonLabel50.Text = Lang.ReadString(LangNow, "KryptonLabel50.text", "LangError_10030") 'Smazat zálohy
         Me.KryptonButton29.Values.Text = Lang.ReadString(LangNow, "KryptonButton29.Values.text", "LangError_10031") 'Odstraňte zálohy na plochu (Složka: Gold!PassC./PassCage/Backup/smazat)
@@ -81,8 +51,6 @@ Partial Public Class Form1
         Me.lblNašepMasko.Values.Text = Lang.ReadString(LangNow, "lblNašepMasko.Values.text", "LangError_10038") '0000|0000|0000|0000|0000
         CType(Me.HbtnMaskovat, ButtonSpec).Text = Lang.ReadString(LangNow, "HbtnMaskovat.text", "LangError_10039") 'Maskovat - Povolit (Sídlo -> Režimy - VP00)
         Me.KryptonLabel39.Values.Text = Lang.ReadString(LangNow, "KryptonLabel39.Values.text", "LangError_10040") 'Prázdno
-        ' Tab pages are set through Text without Me., with keys of the form "XtraTabPageN.text".
-        ' Tab pages 1 to 5, 9 and 10 are the only ones set here.
         XtraTabPage3.Text = Lang.ReadString(LangNow, "XtraTabPage3.text", "LangError_10041") 'Chráněný režim (Sídlo -> Režimy)
         Me.KryptonButton23.Values.Text = Lang.ReadString(LangNow, "KryptonButton23.Values.text", "LangError_10042") 'btnPomočVP01 (Režimy - Režimy - VP01 Sídlo -> Režimy)
         Me.KryptonButton33.Values.Text = Lang.ReadString(LangNow, "KryptonButton33.Values.text", "LangError_10043") 'btnPomočVP03 (Režimy - Režimy - VP01 Sídlo -> Režimy)
@@ -102,9 +70,6 @@ Partial Public Class Form1
         Me.KryptonButton10.Values.Text = Lang.ReadString(LangNow, "KryptonButton10.Values.text", "LangError_10057") 'Zobrazit chybějící uložené zámky (Sídlo -> Nastavit logo)
         Me.KryptonLabel55.Values.Text = Lang.ReadString(LangNow, "KryptonLabel55.Values.text", "LangError_10058") 'Prázdno
         Me.KryptonButton28.Values.Text = Lang.ReadString(LangNow, "KryptonButton28.Values.text", "LangError_10059") 'btnUkázatExplorer (Sídlo -> Nastavit logo)
-        ' The existing comment gives this button the same wording as KryptonButton29, but the two
-        ' read separate keys (markers 10031 and 10060). Changing one entry in the file leaves the
-        ' other unchanged.
         Me.btnOdstraňteZálohy.Values.Text = Lang.ReadString(LangNow, "btnOdstraňteZálohy.Values.text", "LangError_10060") 'Odstraňte zálohy na plochu (Složka: Gold!PassC./PassCage/Backup/smazat) (Zámky -> Smazat zálohu)
         Me.lblMnohoZáloh.Values.Text = Lang.ReadString(LangNow, "lblMnohoZáloh.Values.text", "LangError_10061") 'Back00006 (Zámky -> Smazat zálohu)
         Me.KryptonLabel7.Values.Text = Lang.ReadString(LangNow, "KryptonLabel7.Values.text", "LangError_10062") 'Jeho cílem je pomoc uživatelům při vytvoření těchto budoucích hesel.
@@ -153,9 +118,6 @@ Partial Public Class Form1
         Me.KryptonLabel31.Values.Text = Lang.ReadString(LangNow, "KryptonLabel31.Values.text", "LangError_10110")
         Me.KryptonButton21.Values.Text = Lang.ReadString(LangNow, "KryptonButton21.Values.text", "LangError_10111") 'Obnovit soubor (Nastavení Gold!PassCage 3 - Úklid)
         Me.btnUložitKlíč.Values.Text = Lang.ReadString(LangNow, "btnUložitKlíč.Values.text", "LangError_10112") 'Uložit klíč (VP03 - Sídlo -> Začátek - Akce pro hlavní zámek)
-        ' hbtnUložit is assigned through Values.Text with no ButtonSpec cast, unlike
-        ' hbtnChráněnýRežim and HbtnMaskovat. Its key ends in ".Values.text", so a ".text" entry
-        ' would not be read.
         Me.hbtnUložit.Values.Text = Lang.ReadString(LangNow, "hbtnUložit.Values.text", "LangError_10113") 'Uložit změny do záznamu (Sídlo -> Začátek - Akce pro hlavní zámek)
         Me.KryptonButton15.Values.Text = Lang.ReadString(LangNow, "KryptonButton15.Values.text", "LangError_10114") 'Tento PDF soubor není možné otevřít (PDF)
         Me.KryptonButton32.Values.Text = Lang.ReadString(LangNow, "KryptonButton32.Values.text", "LangError_10115") 'Rozbalit soubor (.zip)
@@ -173,8 +135,6 @@ Partial Public Class Form1
         Me.KryptonButton31.Values.Text = Lang.ReadString(LangNow, "KryptonButton31.Values.text", "LangError_10127") 'Smazat zálohu (Nastavení Gold!PassCage 3 - Úklid)
         Me.KryptonLabel43.Values.Text = Lang.ReadString(LangNow, "KryptonLabel43.Values.text", "LangError_10128") 'Název modu: (Sídlo -> Správa zámku)
         Me.KryptonButton20.Values.Text = Lang.ReadString(LangNow, "KryptonButton20.Values.text", "LangError_10129") 'Historie (Nastavení Gold!PassCage 3 - Úklid)
-        ' rbVýchozí and KryptonRadioButton2 are radio buttons set only through Values.Text, so
-        ' each needs just one entry. Checkboxes need two.
         Me.rbVýchozí.Values.Text = Lang.ReadString(LangNow, "rbVýchozí.Values.text", "LangError_10130") 'Výchozí (Sídlo -> Začátek - Šifrování hesla)
         Me.btnVyřešit.Values.Text = Lang.ReadString(LangNow, "btnVyřešit.Values.text", "LangError_10131") 'Prázdno (Sídlo -> Začátek - Šifrování hesla)
         Me.KryptonButton40.Values.Text = Lang.ReadString(LangNow, "KryptonButton40.Values.text", "LangError_10132") 'Odstranit mód (Zámky -> mód -> Odstranit mód)
@@ -186,9 +146,6 @@ Partial Public Class Form1
         Me.KryptonLabel56.Values.Text = Lang.ReadString(LangNow, "KryptonLabel56.Values.text", "LangError_10139") 'Nastavit Gold!PassCage 3 jako výchozí program, který se otevře při spuštění Windows (Nastavení Gold!PassCage 3)
         Me.KryptonLabel23.Values.Text = Lang.ReadString(LangNow, "KryptonLabel23.Values.text", "LangError_10140") 'Nastavení oddělovače (Nastavení Gold!PassCage 3)
         Me.KryptonLabel8.Values.Text = Lang.ReadString(LangNow, "KryptonLabel8.Values.text", "LangError_10141") 'Automaticky generovat zvláštní znaky (Nastavení Gold!PassCage 3)
-        ' As with the other checkboxes, chbZaklZnaky reads two keys (10142, 10143). A language
-        ' file that has only one of them leaves the other property with whatever ReadString
-        ' returns for a missing key.
         Me.chbZaklZnaky.Text = Lang.ReadString(LangNow, "chbZaklZnaky.text", "LangError_10142") 'Zobrazit základní znaky (Nastavení Gold!PassCage 3)
         Me.chbZaklZnaky.Values.Text = Lang.ReadString(LangNow, "chbZaklZnaky.Values.text", "LangError_10143") 'Zobrazit základní znaky (Nastavení Gold!PassCage 3)
         Me.KryptonLabel47.Text = Lang.ReadString(LangNow, "KryptonLabel47.text", "LangError_10144") 'Odstranit nepotřebné soubory
@@ -206,19 +163,12 @@ Partial Public Class Form1
         Me.chbOnTask.Values.Text = Lang.ReadString(LangNow, "chbOnTask.Values.text", "LangError_10156") 'Načíst uloženou pozici (Sídlo - Začátek)
         Me.KryptonLabel27.Values.Text = Lang.ReadString(LangNow, "KryptonLabel27.Values.text", "LangError_10157") 'Prázdno
         Me.btnVP02.Values.Text = Lang.ReadString(LangNow, "btnVP02.Values.text", "LangError_10158") 'VP02 - Prázdno
-        ' ButtonSpecAny2 takes the same ButtonSpec cast as ButtonSpecAny4 above. Its key uses
-        ' ".text" even though other Krypton controls in this method use ".Values.text".
         CType(Me.ButtonSpecAny2, ButtonSpec).Text = Lang.ReadString(LangNow, "ButtonSpecAny2.text", "LangError_10159") 'Odstranit dočasný zámek (Sídlo - Začátek - Akce pro dočasný zámek)
         Me.KryptonButton13.Values.Text = Lang.ReadString(LangNow, "KryptonButton13.Values.text", "LangError_10160") 'Nastavit výchozí pozici (Sídlo - Začátek)
         Me.KryptonLabel13.Values.Text = Lang.ReadString(LangNow, "KryptonLabel13.Values.text", "LangError_10161") 'Prázdno
-        ' HbtnZrušitUpravy is set through Values.Text like hbtnUložit. Its key has non-ASCII
-        ' letters, so the encoding note above applies.
         Me.HbtnZrušitUpravy.Values.Text = Lang.ReadString(LangNow, "HbtnZrušitUpravy.Values.text", "LangError_10162") 'Zrušit úpravy (Sídlo - Začátek - Akce pro dočasný zámek)
         Me.KryptonButton14.Values.Text = Lang.ReadString(LangNow, "KryptonButton14.Values.text", "LangError_10163") 'Nastavit automaticky (Sídlo - Začátek)
         Me.KryptonButton4.Values.Text = Lang.ReadString(LangNow, "KryptonButton4.Values.text", "LangError_10164") 'Prázdno
-        ' Headers get their main text through Text from "KryptonHeaderN.text". KryptonHeader3 and
-        ' KryptonHeader4 also get a Description further down from separate keys, so each of those
-        ' two needs two entries.
         Me.KryptonHeader3.Text = Lang.ReadString(LangNow, "KryptonHeader3.text", "LangError_10165") 'Vaše oblíbené (Sídlo - Oblíbené)
         Me.KryptonHeader2.Text = Lang.ReadString(LangNow, "KryptonHeader2.text", "LangError_10166") 'Základní (Sídlo -> Kategorie modů)
         Me.KryptonHeader17.Text = Lang.ReadString(LangNow, "KryptonHeader17.text", "LangError_10167") 'Základní (Sídlo - Ikony nástrojů Sídlo a stránka)
@@ -226,9 +176,6 @@ Partial Public Class Form1
         Me.KryptonHeader5.Text = Lang.ReadString(LangNow, "KryptonHeader5.text", "LangError_10169") '(Sídlo - Šifrování hesla)
         Me.KryptonHeader6.Text = Lang.ReadString(LangNow, "KryptonHeader6.text", "LangError_10170") 'Zvláštní znaky
         Me.KryptonHeader11.Text = Lang.ReadString(LangNow, "KryptonHeader11.text", "LangError_10171") '(Sídlo - Správa zámků)
-        ' lblFav01 to lblFav07 show the same wording in the existing comments, but each reads its
-        ' own key and marker (10172 to 10178). A translation therefore needs seven entries, and
-        ' editing one label's entry changes only that label.
         Me.lblFav01.Text = Lang.ReadString(LangNow, "lblFav01.text", "LangError_10172") 'Kategorie vyberete ve verzi: Sídlo -> Oblíbené (kategorie)
         Me.lblFav02.Text = Lang.ReadString(LangNow, "lblFav02.text", "LangError_10173") 'Kategorie vyberete ve verzi: Sídlo -> Oblíbené (kategorie)
         Me.lblFav03.Text = Lang.ReadString(LangNow, "lblFav03.text", "LangError_10174") 'Kategorie vyberete ve verzi: Sídlo -> Oblíbené (kategorie)
@@ -240,13 +187,9 @@ Partial Public Class Form1
         Me.KryptonHeader19.Text = Lang.ReadString(LangNow, "KryptonHeader19.text", "LangError_10180") 'Seznam modů (Zámky - Mody)
         Me.KryptonHeader15.Text = Lang.ReadString(LangNow, "KryptonHeader15.text", "LangError_10181") 'Nastavení hesla (Sídlo - Správa zámků)
         Me.KryptonHeader9.Text = Lang.ReadString(LangNow, "KryptonHeader9.text", "LangError_10182") 'Smazat zálohu (Zámky)
-        ' khLogin is a header set through Text. Its existing comment gives the same wording as
-        ' XtraTabPage3 and hbtnChráněnýRežim, but it reads its own key (marker 10183).
         Me.khLogin.Text = Lang.ReadString(LangNow, "khLogin.text", "LangError_10183") 'Chráněný režim (Sídlo -> Režimy)
         Me.KryptonHeader25.Text = Lang.ReadString(LangNow, "KryptonHeader25.text", "LangError_10184") 'Archiv (Archiv)
         Me.KryptonHeader1.Text = Lang.ReadString(LangNow, "KryptonHeader1.text", "LangError_10185") 'Jednodušší režimy (Režimy (model modu))
-        ' lbAll, KryptonLabel65 and KryptonLabel67 share wording in the existing comments but read
-        ' three separate keys (10186, 10194, 10195).
         Me.lbAll.Text = Lang.ReadString(LangNow, "lbAll.text", "LangError_10186") 'Kategorie vyberete ve verzi
         Me.KryptonHeader18.Text = Lang.ReadString(LangNow, "KryptonHeader18.text", "LangError_10187") 'Sídlo v PassCage 3 (Ikony nástrojů Sídlo a stránka)
         Me.KryptonHeader13.Text = Lang.ReadString(LangNow, "KryptonHeader13.text", "LangError_10188") 'Správa zámku (Sídlo - Správa zámků)
@@ -257,16 +200,9 @@ Partial Public Class Form1
         Me.KryptonHeader10.Text = Lang.ReadString(LangNow, "KryptonHeader10.text", "LangError_10193") 'Obnovení hlavního hesla (Sídlo)
         Me.KryptonLabel65.Text = Lang.ReadString(LangNow, "KryptonLabel65.text", "LangError_10194") 'Kategorie vyberete ve verzi
         Me.KryptonLabel67.Text = Lang.ReadString(LangNow, "KryptonLabel67.text", "LangError_10195") 'Kategorie vyberete ve verzi
-        ' Values is cast to HeaderValuesBase to reach Description, which is separate from the
-        ' header's Text set earlier from "KryptonHeader3.text". The Description key ends in
-        ' ".Values.Description", so both header entries must be present for the header to be fully
-        ' translated.
         CType(Me.KryptonHeader3.Values, HeaderValuesBase).Description = Lang.ReadString(LangNow, "KryptonHeader3.Values.Description", "LangError_10196") 'Kategorie vyberete ve verzi: Sídlo -> Oblíbené (kategorie) (Sídlo - Oblíbené)
         CType(Me.KryptonHeader4.Values, HeaderValuesBase).Description = Lang.ReadString(LangNow, "KryptonHeader4.Values.Description", "LangError_10197") 'Kategorie vyberete ve verzi: Sídlo -> Oblíbené (kategorie) (Sídlo - Oblíbené)
 
-        ' Marker 10344 lies outside the 10002–10197 run used above, as do the tooltip markers
-        ' 10318–10337. A new entry should take a number not already used in this method, so every
-        ' marker still maps to one line.
         Me.KryptonLabel64.Text = Lang.ReadString(LangNow, "KryptonLabel64.text", "LangError_10344") 'Nepoužívejte'.'ve složce SendTo - verze pro EXE (Uvítání)
 
     End Sub
