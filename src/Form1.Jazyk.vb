@@ -39,7 +39,7 @@ Partial Public Class Form1
         Me.lblHesloZnovu.Values.Text = Lang.ReadString(LangNow, "lblHesloZnovu.Values.text", "LangError_10026") 'Zadaný text větší než platný a neplatný (Sídlo -> Začátek - Šifrování hesla)
         Me.KryptonLabel24.Values.Text = Lang.ReadString(LangNow, "KryptonLabel24.Values.text", "LangError_10027") 'Od (Sídlo -> Režimy)
         Me.KryptonLabel34.Values.Text = Lang.ReadString(LangNow, "KryptonLabel34.Values.text", "LangError_10028") 'Prázdno
-        CType(Me.hbtnChráněnýRežim, ButtonSpec).Text = Lang.ReadString(LangNow, "hbtnChráněnýRežim.text", "LangError_10029") 'Chráněný režim (Sídlo -> Režimy - VP01)
+        Me.hbtnChráněnýRežim.Text = Lang.ReadString(LangNow, "hbtnChráněnýRežim.text", "LangError_10029") 'Chráněný režim (Sídlo -> Režimy - VP01)
         Me.KryptonLabel50.Text = Lang.ReadString(LangNow, "KryptonLabel50.text", "LangError_10030") 'Smazat zálohy
         Me.KryptonButton29.Values.Text = Lang.ReadString(LangNow, "KryptonButton29.Values.text", "LangError_10031") 'Odstraňte zálohy na plochu (Složka: Gold!PassC./PassCage/Backup/smazat)
         Me.KryptonLabel25.Values.Text = Lang.ReadString(LangNow, "KryptonLabel25.Values.text", "LangError_10032") 'Do (Sídlo -> Režimy)
@@ -49,7 +49,7 @@ Partial Public Class Form1
         Me.chbMalaPismena.Text = Lang.ReadString(LangNow, "chbMalaPismena.text", "LangError_10036") 'Číselný systém (Sídlo -> Začátek - Šifrování hesla)
         Me.chbMalaPismena.Values.Text = Lang.ReadString(LangNow, "chbMalaPismena.Values.text", "LangError_10037") 'Číselný systém
         Me.lblNašepMasko.Values.Text = Lang.ReadString(LangNow, "lblNašepMasko.Values.text", "LangError_10038") '0000|0000|0000|0000|0000
-        CType(Me.HbtnMaskovat, ButtonSpec).Text = Lang.ReadString(LangNow, "HbtnMaskovat.text", "LangError_10039") 'Maskovat - Povolit (Sídlo -> Režimy - VP00)
+        Me.HbtnMaskovat.Text = Lang.ReadString(LangNow, "HbtnMaskovat.text", "LangError_10039") 'Maskovat - Povolit (Sídlo -> Režimy - VP00)
         Me.KryptonLabel39.Values.Text = Lang.ReadString(LangNow, "KryptonLabel39.Values.text", "LangError_10040") 'Prázdno
         XtraTabPage3.Text = Lang.ReadString(LangNow, "XtraTabPage3.text", "LangError_10041") 'Chráněný režim (Sídlo -> Režimy)
         Me.KryptonButton23.Values.Text = Lang.ReadString(LangNow, "KryptonButton23.Values.text", "LangError_10042") 'btnPomočVP01 (Režimy - Režimy - VP01 Sídlo -> Režimy)
@@ -79,7 +79,7 @@ Partial Public Class Form1
         Me.KryptonLabel1.Values.Text = Lang.ReadString(LangNow, "KryptonLabel1.Values.text", "LangError_10066") 'Prázdno (Nastavení Gold!PassCage 3 - Online aktivace)
         Me.KryptonButton6.Values.Text = Lang.ReadString(LangNow, "KryptonButton6.Values.text", "LangError_10067") 'Reset hesla Gold!PassCage 3 (Nastavení Gold!PassCage 3)
         Me.KryptonButton27.Values.Text = Lang.ReadString(LangNow, "KryptonButton27.Values.text", "LangError_10068") 'Otevřít výchozí zámek (Nastavení Gold!PassCage 3)
-        CType(Me.ButtonSpecAny4, ButtonSpec).Text = Lang.ReadString(LangNow, "ButtonSpecAny4.text", "LangError_10069") 'Aktivovat (Nastavení Gold!PassCage 3 - Online aktivace)
+        Me.ButtonSpecAny4.Text = Lang.ReadString(LangNow, "ButtonSpecAny4.text", "LangError_10069") 'Aktivovat (Nastavení Gold!PassCage 3 - Online aktivace)
         Me.lblOnlineAktivace.Values.Text = Lang.ReadString(LangNow, "lblOnlineAktivace.Values.text", "LangError_10071") 'Zadejte kód (Nastavení Gold!PassCage 3 - Online aktivace)
         Me.KryptonLabel40.Text = Lang.ReadString(LangNow, "KryptonLabel40.text", "LangError_10072") 'Online aktivace (Nastavení Gold!PassCage 3)
         Me.KryptonLabel58.Values.Text = Lang.ReadString(LangNow, "KryptonLabel58.Values.text", "LangError_10073") 'Prázdno Gold!PassCage 3 (Nastavení Gold!PassCage 3 - Hlavní heslo aplikace) 
@@ -163,7 +163,7 @@ Partial Public Class Form1
         Me.chbOnTask.Values.Text = Lang.ReadString(LangNow, "chbOnTask.Values.text", "LangError_10156") 'Načíst uloženou pozici (Sídlo - Začátek)
         Me.KryptonLabel27.Values.Text = Lang.ReadString(LangNow, "KryptonLabel27.Values.text", "LangError_10157") 'Prázdno
         Me.btnVP02.Values.Text = Lang.ReadString(LangNow, "btnVP02.Values.text", "LangError_10158") 'VP02 - Prázdno
-        CType(Me.ButtonSpecAny2, ButtonSpec).Text = Lang.ReadString(LangNow, "ButtonSpecAny2.text", "LangError_10159") 'Odstranit dočasný zámek (Sídlo - Začátek - Akce pro dočasný zámek)
+        Me.ButtonSpecAny2.Text = Lang.ReadString(LangNow, "ButtonSpecAny2.text", "LangError_10159") 'Odstranit dočasný zámek (Sídlo - Začátek - Akce pro dočasný zámek)
         Me.KryptonButton13.Values.Text = Lang.ReadString(LangNow, "KryptonButton13.Values.text", "LangError_10160") 'Nastavit výchozí pozici (Sídlo - Začátek)
         Me.KryptonLabel13.Values.Text = Lang.ReadString(LangNow, "KryptonLabel13.Values.text", "LangError_10161") 'Prázdno
         Me.HbtnZrušitUpravy.Values.Text = Lang.ReadString(LangNow, "HbtnZrušitUpravy.Values.text", "LangError_10162") 'Zrušit úpravy (Sídlo - Začátek - Akce pro dočasný zámek)
@@ -200,8 +200,8 @@ Partial Public Class Form1
         Me.KryptonHeader10.Text = Lang.ReadString(LangNow, "KryptonHeader10.text", "LangError_10193") 'Obnovení hlavního hesla (Sídlo)
         Me.KryptonLabel65.Text = Lang.ReadString(LangNow, "KryptonLabel65.text", "LangError_10194") 'Kategorie vyberete ve verzi
         Me.KryptonLabel67.Text = Lang.ReadString(LangNow, "KryptonLabel67.text", "LangError_10195") 'Kategorie vyberete ve verzi
-        CType(Me.KryptonHeader3.Values, HeaderValuesBase).Description = Lang.ReadString(LangNow, "KryptonHeader3.Values.Description", "LangError_10196") 'Kategorie vyberete ve verzi: Sídlo -> Oblíbené (kategorie) (Sídlo - Oblíbené)
-        CType(Me.KryptonHeader4.Values, HeaderValuesBase).Description = Lang.ReadString(LangNow, "KryptonHeader4.Values.Description", "LangError_10197") 'Kategorie vyberete ve verzi: Sídlo -> Oblíbené (kategorie) (Sídlo - Oblíbené)
+        Me.KryptonHeader3.Values.Description = Lang.ReadString(LangNow, "KryptonHeader3.Values.Description", "LangError_10196") 'Kategorie vyberete ve verzi: Sídlo -> Oblíbené (kategorie) (Sídlo - Oblíbené)
+        Me.KryptonHeader4.Values.Description = Lang.ReadString(LangNow, "KryptonHeader4.Values.Description", "LangError_10197") 'Kategorie vyberete ve verzi: Sídlo -> Oblíbené (kategorie) (Sídlo - Oblíbené)
 
         Me.KryptonLabel64.Text = Lang.ReadString(LangNow, "KryptonLabel64.text", "LangError_10344") 'Nepoužívejte'.'ve složce SendTo - verze pro EXE (Uvítání)
 

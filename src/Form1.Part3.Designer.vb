@@ -493,7 +493,7 @@ Partial Class Form1
         Me.lbAll.Location = New System.Drawing.Point(0, 0)
         Me.lbAll.Name = "lbAll"
         Me.lbAll.Size = New System.Drawing.Size(186, 28)
-        CType(Me.lbAll.StateCommon, ComponentFactory.Krypton.Toolkit.PaletteTripleRedirect).Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(207, Byte), Integer), CType(CType(231, Byte), Integer))
+        Me.lbAll.StateCommon.Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(207, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.lbAll.TabIndex = 4
         Me.lbAll.Values.Description = ""
         Me.lbAll.Values.Heading = "Všechny záznamy"
@@ -546,7 +546,7 @@ Partial Class Form1
         Me.lblFav01.Location = New System.Drawing.Point(0, 0)
         Me.lblFav01.Name = "lblFav01"
         Me.lblFav01.Size = New System.Drawing.Size(186, 28)
-        CType(Me.lblFav01.StateCommon, ComponentFactory.Krypton.Toolkit.PaletteTripleRedirect).Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(207, Byte), Integer), CType(CType(231, Byte), Integer))
+        Me.lblFav01.StateCommon.Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(207, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.lblFav01.TabIndex = 2
         Me.lblFav01.Values.Description = ""
         Me.lblFav01.Values.Heading = "Oblíbené 1"
@@ -573,7 +573,7 @@ Partial Class Form1
         Me.lblFav02.Location = New System.Drawing.Point(0, 0)
         Me.lblFav02.Name = "lblFav02"
         Me.lblFav02.Size = New System.Drawing.Size(186, 28)
-        CType(Me.lblFav02.StateCommon, ComponentFactory.Krypton.Toolkit.PaletteTripleRedirect).Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(207, Byte), Integer), CType(CType(231, Byte), Integer))
+        Me.lblFav02.StateCommon.Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(207, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.lblFav02.TabIndex = 1
         Me.lblFav02.Values.Description = ""
         Me.lblFav02.Values.Heading = "Oblíbené 2"
@@ -600,7 +600,7 @@ Partial Class Form1
         Me.lblFav03.Location = New System.Drawing.Point(0, 0)
         Me.lblFav03.Name = "lblFav03"
         Me.lblFav03.Size = New System.Drawing.Size(186, 28)
-        CType(Me.lblFav03.StateCommon, ComponentFactory.Krypton.Toolkit.PaletteTripleRedirect).Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(207, Byte), Integer), CType(CType(231, Byte), Integer))
+        Me.lblFav03.StateCommon.Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(207, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.lblFav03.TabIndex = 1
         Me.lblFav03.Values.Description = ""
         Me.lblFav03.Values.Heading = "Oblíbené 3"
@@ -627,7 +627,7 @@ Partial Class Form1
         Me.lblFav04.Location = New System.Drawing.Point(0, 0)
         Me.lblFav04.Name = "lblFav04"
         Me.lblFav04.Size = New System.Drawing.Size(186, 28)
-        CType(Me.lblFav04.StateCommon, ComponentFactory.Krypton.Toolkit.PaletteTripleRedirect).Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(207, Byte), Integer), CType(CType(231, Byte), Integer))
+        Me.lblFav04.StateCommon.Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(207, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.lblFav04.TabIndex = 1
         Me.lblFav04.Values.Description = ""
         Me.lblFav04.Values.Heading = "Oblíbené 4"
@@ -654,7 +654,7 @@ Partial Class Form1
         Me.lblFav05.Location = New System.Drawing.Point(0, 0)
         Me.lblFav05.Name = "lblFav05"
         Me.lblFav05.Size = New System.Drawing.Size(186, 28)
-        CType(Me.lblFav05.StateCommon, ComponentFactory.Krypton.Toolkit.PaletteTripleRedirect).Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(207, Byte), Integer), CType(CType(231, Byte), Integer))
+        Me.lblFav05.StateCommon.Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(207, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.lblFav05.TabIndex = 1
         Me.lblFav05.Values.Description = ""
         Me.lblFav05.Values.Heading = "Oblíbené 5"
@@ -681,7 +681,7 @@ Partial Class Form1
         Me.lblFav06.Location = New System.Drawing.Point(0, 0)
         Me.lblFav06.Name = "lblFav06"
         Me.lblFav06.Size = New System.Drawing.Size(186, 28)
-        CType(Me.lblFav06.StateCommon, ComponentFactory.Krypton.Toolkit.PaletteTripleRedirect).Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(207, Byte), Integer), CType(CType(231, Byte), Integer))
+        Me.lblFav06.StateCommon.Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(207, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.lblFav06.TabIndex = 1
         Me.lblFav06.Values.Description = ""
         Me.lblFav06.Values.Heading = "Oblíbené 6"
@@ -708,7 +708,7 @@ Partial Class Form1
         Me.lblFav07.Location = New System.Drawing.Point(0, 0)
         Me.lblFav07.Name = "lblFav07"
         Me.lblFav07.Size = New System.Drawing.Size(186, 28)
-        CType(Me.lblFav07.StateCommon, ComponentFactory.Krypton.Toolkit.PaletteTripleRedirect).Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(207, Byte), Integer), CType(CType(231, Byte), Integer))
+        Me.lblFav07.StateCommon.Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(207, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.lblFav07.TabIndex = 1
         Me.lblFav07.Values.Description = ""
         Me.lblFav07.Values.Heading = "Oblíbené 7"
@@ -721,7 +721,7 @@ Partial Class Form1
         Me.KryptonHeader25.Location = New System.Drawing.Point(0, 0)
         Me.KryptonHeader25.Name = "KryptonHeader25"
         Me.KryptonHeader25.Size = New System.Drawing.Size(856, 30)
-        CType(Me.KryptonHeader25.StateCommon, ComponentFactory.Krypton.Toolkit.PaletteTripleRedirect).Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(207, Byte), Integer), CType(CType(231, Byte), Integer))
+        Me.KryptonHeader25.StateCommon.Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(207, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.KryptonHeader25.TabIndex = 48
         Me.KryptonHeader25.Values.Description = ""
         Me.KryptonHeader25.Values.Heading = "Správce hesel"

@@ -98,7 +98,7 @@ Partial Class Form1
         Me.KryptonHeader14.Location = New System.Drawing.Point(0, 0)
         Me.KryptonHeader14.Name = "KryptonHeader14"
         Me.KryptonHeader14.Size = New System.Drawing.Size(374, 30)
-        CType(Me.KryptonHeader14.StateCommon, ComponentFactory.Krypton.Toolkit.PaletteTripleRedirect).Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(207, Byte), Integer), CType(CType(231, Byte), Integer))
+        Me.KryptonHeader14.StateCommon.Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(207, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.KryptonHeader14.TabIndex = 6
         Me.KryptonHeader14.Values.Description = ""
         Me.KryptonHeader14.Values.Heading = "Soukromá poznámka"
@@ -282,7 +282,7 @@ Partial Class Form1
         Me.KryptonHeader13.Location = New System.Drawing.Point(0, 0)
         Me.KryptonHeader13.Name = "KryptonHeader13"
         Me.KryptonHeader13.Size = New System.Drawing.Size(374, 30)
-        CType(Me.KryptonHeader13.StateCommon, ComponentFactory.Krypton.Toolkit.PaletteTripleRedirect).Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(207, Byte), Integer), CType(CType(231, Byte), Integer))
+        Me.KryptonHeader13.StateCommon.Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(207, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.KryptonHeader13.TabIndex = 17
         Me.KryptonHeader13.Values.Description = ""
         Me.KryptonHeader13.Values.Heading = "Oblíbené kategorie"
@@ -396,7 +396,7 @@ Partial Class Form1
         Me.KryptonHeader12.Location = New System.Drawing.Point(0, 0)
         Me.KryptonHeader12.Name = "KryptonHeader12"
         Me.KryptonHeader12.Size = New System.Drawing.Size(473, 30)
-        CType(Me.KryptonHeader12.StateCommon, ComponentFactory.Krypton.Toolkit.PaletteTripleRedirect).Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(207, Byte), Integer), CType(CType(231, Byte), Integer))
+        Me.KryptonHeader12.StateCommon.Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(207, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.KryptonHeader12.TabIndex = 8
         Me.KryptonHeader12.Values.Description = ""
         Me.KryptonHeader12.Values.Heading = "Generátor hesel"

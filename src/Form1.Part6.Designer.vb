@@ -9,7 +9,7 @@ Partial Class Form1
         Me.KryptonHeader20.Location = New System.Drawing.Point(0, 0)
         Me.KryptonHeader20.Name = "KryptonHeader20"
         Me.KryptonHeader20.Size = New System.Drawing.Size(350, 30)
-        CType(Me.KryptonHeader20.StateCommon, ComponentFactory.Krypton.Toolkit.PaletteTripleRedirect).Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(207, Byte), Integer), CType(CType(231, Byte), Integer))
+        Me.KryptonHeader20.StateCommon.Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(207, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.KryptonHeader20.TabIndex = 0
         Me.KryptonHeader20.Values.Description = ""
         Me.KryptonHeader20.Values.Heading = "Styly"
@@ -69,7 +69,7 @@ Partial Class Form1
         Me.KryptonHeader6.Location = New System.Drawing.Point(0, 0)
         Me.KryptonHeader6.Name = "KryptonHeader6"
         Me.KryptonHeader6.Size = New System.Drawing.Size(498, 30)
-        CType(Me.KryptonHeader6.StateCommon, ComponentFactory.Krypton.Toolkit.PaletteTripleRedirect).Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(207, Byte), Integer), CType(CType(231, Byte), Integer))
+        Me.KryptonHeader6.StateCommon.Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(207, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.KryptonHeader6.TabIndex = 2
         Me.KryptonHeader6.Values.Description = ""
         Me.KryptonHeader6.Values.Heading = "Obecné"
@@ -186,7 +186,7 @@ Partial Class Form1
         Me.KryptonHeader15.Location = New System.Drawing.Point(0, 0)
         Me.KryptonHeader15.Name = "KryptonHeader15"
         Me.KryptonHeader15.Size = New System.Drawing.Size(856, 30)
-        CType(Me.KryptonHeader15.StateCommon, ComponentFactory.Krypton.Toolkit.PaletteTripleRedirect).Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(207, Byte), Integer), CType(CType(231, Byte), Integer))
+        Me.KryptonHeader15.StateCommon.Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(207, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.KryptonHeader15.TabIndex = 1
         Me.KryptonHeader15.Values.Description = ""
         Me.KryptonHeader15.Values.Heading = "Prohlížeč"
@@ -265,7 +265,7 @@ Partial Class Form1
         Me.KryptonHeader5.Location = New System.Drawing.Point(0, 0)
         Me.KryptonHeader5.Name = "KryptonHeader5"
         Me.KryptonHeader5.Size = New System.Drawing.Size(418, 30)
-        CType(Me.KryptonHeader5.StateCommon, ComponentFactory.Krypton.Toolkit.PaletteTripleRedirect).Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(207, Byte), Integer), CType(CType(231, Byte), Integer))
+        Me.KryptonHeader5.StateCommon.Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(207, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.KryptonHeader5.TabIndex = 2
         Me.KryptonHeader5.Values.Description = ""
         Me.KryptonHeader5.Values.Heading = "Nápověda"
@@ -343,7 +343,7 @@ Partial Class Form1
         Me.KryptonHeader4.Location = New System.Drawing.Point(0, 0)
         Me.KryptonHeader4.Name = "KryptonHeader4"
         Me.KryptonHeader4.Size = New System.Drawing.Size(418, 30)
-        CType(Me.KryptonHeader4.StateCommon, ComponentFactory.Krypton.Toolkit.PaletteTripleRedirect).Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(207, Byte), Integer), CType(CType(231, Byte), Integer))
+        Me.KryptonHeader4.StateCommon.Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(207, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.KryptonHeader4.TabIndex = 5
         Me.KryptonHeader4.Values.Description = ""
         Me.KryptonHeader4.Values.Heading = "O programu"
@@ -512,7 +512,7 @@ Partial Class Form1
         Me.KryptonHeader3.Location = New System.Drawing.Point(0, 0)
         Me.KryptonHeader3.Name = "KryptonHeader3"
         Me.KryptonHeader3.Size = New System.Drawing.Size(430, 30)
-        CType(Me.KryptonHeader3.StateCommon, ComponentFactory.Krypton.Toolkit.PaletteTripleRedirect).Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(207, Byte), Integer), CType(CType(231, Byte), Integer))
+        Me.KryptonHeader3.StateCommon.Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(207, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.KryptonHeader3.TabIndex = 15
         Me.KryptonHeader3.Values.Description = ""
         Me.KryptonHeader3.Values.Heading = "Aktivace"
@@ -589,7 +589,7 @@ Partial Class Form1
         Me.KryptonHeader2.Location = New System.Drawing.Point(0, 0)
         Me.KryptonHeader2.Name = "KryptonHeader2"
         Me.KryptonHeader2.Size = New System.Drawing.Size(418, 30)
-        CType(Me.KryptonHeader2.StateCommon, ComponentFactory.Krypton.Toolkit.PaletteTripleRedirect).Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(207, Byte), Integer), CType(CType(231, Byte), Integer))
+        Me.KryptonHeader2.StateCommon.Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(207, Byte), Integer), CType(CType(231, Byte), Integer))
         Me.KryptonHeader2.TabIndex = 4
         Me.KryptonHeader2.Values.Description = ""
         Me.KryptonHeader2.Values.Heading = "Aktualizace"

@@ -6,12 +6,12 @@ Partial Public Class Form1
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponentPart7()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))
-        CType(Me.KryptonHeader1.StateCommon, ComponentFactory.Krypton.Toolkit.PaletteTripleRedirect).Back.Color1 = System.Drawing.Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(207, Byte), Integer), CType(CType(231, Byte), Integer))
-        CType(Me.KryptonHeader1.StateCommon, ComponentFactory.Krypton.Toolkit.PaletteTripleRedirect).Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(207, Byte), Integer), CType(CType(231, Byte), Integer))
-        CType(Me.KryptonHeader1.StateCommon, ComponentFactory.Krypton.Toolkit.PaletteTripleRedirect).Border.DrawBorders = CType((((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Top Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Bottom) _
+        Me.KryptonHeader1.StateCommon.Back.Color1 = System.Drawing.Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(207, Byte), Integer), CType(CType(231, Byte), Integer))
+        Me.KryptonHeader1.StateCommon.Back.Color2 = System.Drawing.Color.FromArgb(CType(CType(188, Byte), Integer), CType(CType(207, Byte), Integer), CType(CType(231, Byte), Integer))
+        Me.KryptonHeader1.StateCommon.Border.DrawBorders = CType((((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Top Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Bottom) _
             Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Left) _
             Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Right), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders)
-        CType(Me.KryptonHeader1.StateCommon, ComponentFactory.Krypton.Toolkit.PaletteTripleRedirect).Border.Width = 0
+        Me.KryptonHeader1.StateCommon.Border.Width = 0
         Me.KryptonHeader1.TabIndex = 10
         Me.KryptonHeader1.Values.Description = ""
         Me.KryptonHeader1.Values.Heading = "Stav programu"
@@ -57,13 +57,13 @@ Partial Public Class Form1
         Me.MaximumSize = New System.Drawing.Size(900, 500)
         Me.MinimumSize = New System.Drawing.Size(900, 500)
         Me.Name = "Form1"
-        CType(Me.StateCommon, ComponentFactory.Krypton.Toolkit.PaletteDoubleRedirect).Border.DrawBorders = CType((((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Top Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Bottom) _
+        Me.StateCommon.Border.DrawBorders = CType((((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Top Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Bottom) _
             Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Left) _
             Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Right), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders)
-        CType(Me.StateCommon.Header, ComponentFactory.Krypton.Toolkit.PaletteTripleRedirect).Border.DrawBorders = CType((((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Top Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Bottom) _
+        Me.StateCommon.Header.Border.DrawBorders = CType((((ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Top Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Bottom) _
             Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Left) _
             Or ComponentFactory.Krypton.Toolkit.PaletteDrawBorders.Right), ComponentFactory.Krypton.Toolkit.PaletteDrawBorders)
-        CType(Me.StateCommon.Header, ComponentFactory.Krypton.Toolkit.PaletteTripleRedirect).Border.Width = 0
+        Me.StateCommon.Header.Border.Width = 0
         Me.Text = "Gold! PassCage 3"
         CType(Me.KryptonPanel2, System.ComponentModel.ISupportInitialize).EndInit()
         Me.KryptonPanel2.ResumeLayout(False)

@@ -182,12 +182,7 @@ Namespace ComponentFactory.Krypton.Toolkit
         End Property
     End Class
 
-    Public Class HeaderValuesBase
-        Public Property Description As String = ""
-    End Class
-
     Public Class HeaderValues
-        Inherits HeaderValuesBase
         Private ReadOnly owner As KryptonHeader
         Public Sub New(owner As KryptonHeader)
             Me.owner = owner
@@ -201,6 +196,7 @@ Namespace ComponentFactory.Krypton.Toolkit
             End Set
         End Property
         Public Property Image As Image
+        Public Property Description As String = ""
     End Class
 #End Region
 
