@@ -1,6 +1,4 @@
 Partial Class Form1
-    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
-
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
     'Do not modify it using the code editor.

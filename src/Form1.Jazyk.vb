@@ -1,12 +1,4 @@
-Imports ComponentFactory.Krypton.Toolkit
-Imports DevExpress.XtraEditors
-Imports DevExpress.Utils.Frames
-Imports DevExpress.Utils.Paint
-Imports DevExpress.Utils
-
 Partial Public Class Form1
-    Inherits KryptonForm
-
     Public Sub LoadLang()
         ToolTip1.SetToolTip(KryptonButton36, Lang.ReadString(LangNow, "KryptonButton36", "LangError_10334")) 'Obnovit zámek po zadané době
         ToolTip1.SetToolTip(KryptonButton17, Lang.ReadString(LangNow, "msg10318", "LangError_10318")) 'Nastavit velikost štítu aplikace (zobrazení skrývaní) - (Maskování)

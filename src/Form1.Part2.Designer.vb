@@ -1,6 +1,4 @@
 Partial Class Form1
-    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
-
     'POZOR: Následující procedura je vyžadována programed návrháře
     'Může být upravována pomocí Windows Form Designer.  
     'Neupravovávejte tuto procedura v editoru kódu.

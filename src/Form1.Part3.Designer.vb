@@ -1,6 +1,4 @@
 Partial Class Form1
-    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
-
     'POZOR: Následující procedura je vyžadována programem návrháře
     'Může být upravována pomocí Windows Form Designer.
     'Neupravujte tuto proceduru v editoru kódu.

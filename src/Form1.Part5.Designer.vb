@@ -1,6 +1,4 @@
 Partial Class Form1
-    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
-
     'VAROVÁNÍ: Následující kód je vyžadován Návrhářem formulářů systému Windows
     'Může být upraveno pomocí Návrháře formulářů systému Windows.  
     'Neupravovat pomocí editoru kódu.

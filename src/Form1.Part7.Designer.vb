@@ -1,8 +1,4 @@
-Imports ComponentFactory.Krypton.Toolkit
-
 Partial Public Class Form1
-    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
-
     <System.Diagnostics.DebuggerStepThrough()>
     Private Sub InitializeComponentPart7()
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Form1))

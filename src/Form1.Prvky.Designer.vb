@@ -1,6 +1,4 @@
 Partial Class Form1
-    Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
-
     Friend WithEvents KryptonManager1 As ComponentFactory.Krypton.Toolkit.KryptonManager
     Friend WithEvents KryptonPanel2 As ComponentFactory.Krypton.Toolkit.KryptonPanel
     Friend WithEvents XtraTabControl1 As DevExpress.XtraTab.XtraTabControl

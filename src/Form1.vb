@@ -1,12 +1,3 @@
-Imports System.IO
-Imports Ionic.Zip
-Imports System.Security.Cryptography
-Imports System.Threading
-Imports System.Runtime.InteropServices
-Imports System.Net.Mail
-Imports rtbPrint, rtbPrint.RichTextBoxPrintCtrl
-Imports System.Windows
-
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class Form1
     Inherits ComponentFactory.Krypton.Toolkit.KryptonForm
